@@ -128,6 +128,10 @@ Public Class Form1
                 End If
 
             Catch ex As TimeoutException
+            Catch ex As Exception
+                ' The port failed or was closed under the reader: the loop ends here, and Stop and
+                ' closing the form still work.
+                Exit While
             End Try
 
 
@@ -257,11 +261,14 @@ Public Class Form1
         'Timer funzionante che quando vede la variabile del thread RisposteRs232 maggiore di zero 
         'provvede ad aggiornarali varie TextBox
         If RisposteRS232 > 0 Then
+            ' The byte is taken and RisposteRS232 reset in one step, so a byte that the reader
+            ' stores meanwhile waits for the next tick.
+            Dim risposta As Integer = Interlocked.Exchange(RisposteRS232, 0)
             TxtRicevuto.Text = ""
             ' The byte is shown as its decimal code here and as a character below. For example,
             ' byte 83 shows "83" and "S".
-            TxtRicevuto.Text = RisposteRS232
-            TxtChar.Text = Chr(RisposteRS232)
+            TxtRicevuto.Text = risposta
+            TxtChar.Text = Chr(risposta)
             ' Each input has one code letter that sets its box and one that clears it: S/T for
             ' input 1, U/V for 2, W/Y for 3, J/K for 4, Z/a for 5, b/c for 6, d/e for 7 and f/g
             ' for 8. Codes not in this list only update the two text boxes.
@@ -313,7 +320,6 @@ Public Class Form1
             If TxtChar.Text = "g" Then
                 ChkPuls8.Checked = False
             End If
-            RisposteRS232 = 0
         End If
     End Sub
 
@@ -364,7 +370,13 @@ Private Sub BtnStart_Click(ByVal sender As System.Object, ByVal e As System.Even
         _serialPort.PortName = SetPortName("COM12")
     End If
     ' The port opens before the reader starts, because the reader calls Read on it.
-    _serialPort.Open()
+    Try
+        _serialPort.Open()
+    Catch ex As Exception
+        ' A port that is busy or not present leaves the commands disabled, and Start may be pressed again.
+        MessageBox.Show("Impossibile aprire la porta " & _serialPort.PortName)
+        Exit Sub
+    End Try
     ' This is set before Start, so a loop left stopped by an earlier Stop does not exit at once.
     continua = True
     ' A Thread object can be started only once, so after a Stop a fresh one is built. The first

@@ -58,6 +58,11 @@ Public Class Banco
         Return GetType(Rele_USB.Form1).GetField("_serialPort", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
     End Function
 
+    ''' <summary>Form1's reader thread, also kept to itself.</summary>
+    Public Shared Function LettoreDelForm(ByVal f As Rele_USB.Form1) As Threading.Thread
+        Return GetType(Rele_USB.Form1).GetField("readThread", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+    End Function
+
     Private Sub LeggiEChiudiMessaggi(ByVal sender As Object, ByVal e As EventArgs)
         For Each aperto In Application.OpenForms.Cast(Of Form)().ToArray()
             ' Mono's message box is a form that keeps its text in this field.

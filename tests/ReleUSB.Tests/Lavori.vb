@@ -63,6 +63,15 @@ Public Class Lavori
     End Sub
 
     <Fact>
+    Public Sub Start_con_una_porta_assente_mostra_il_messaggio_e_lascia_i_comandi_spenti()
+        Dim f = banco.Apri("/dev/nessuna")
+        f.BtnStart.PerformClick()
+        Assert.Equal({"Impossibile aprire la porta /dev/nessuna"}, banco.Messaggi)
+        Assert.True(f.BtnStart.Enabled)
+        Assert.False(f.BtnStop.Enabled Or f.Button1.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub Start_con_un_COM_scelto_chiede_di_nuovo_la_porta()
         Dim f = banco.Apri("/dev/nessuna" & vbLf & vbLf & vbLf & vbLf & vbLf & vbLf & banco.Porta & vbLf)
         f.RadioButton2.Checked = True
@@ -147,6 +156,19 @@ Public Class Lavori
     End Sub
 
     <Fact>
+    Public Sub Il_lettore_finisce_quando_la_porta_cade_e_Stop_funziona_ancora()
+        Dim f = Avviato()
+        Dim lettore = Banco.LettoreDelForm(f)
+        Banco.PortaDelForm().Close()
+        ' The loop that the form's reader runs, here on the test's thread too: the test host keeps
+        ' quiet about an exception that ends another thread, but not about one on its own.
+        Rele_USB.Form1.Read()
+        Assert.True(lettore.Join(3000))
+        f.BtnStop.PerformClick()
+        Assert.True(f.BtnStart.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub I_link_arrivano_a_Process_Start()
         Dim f = banco.Apri(banco.Porta)
         For Each etichetta In {f.LinkLabel3, f.LinkLabel4}
@@ -161,7 +183,7 @@ Public Class Lavori
     <Fact>
     Public Sub Chiudere_la_finestra_connessa_ferma_il_lettore_e_chiude_la_porta()
         Dim f = Avviato()
-        Dim lettore As Threading.Thread = GetType(Rele_USB.Form1).GetField("readThread", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+        Dim lettore = Banco.LettoreDelForm(f)
         Assert.True(lettore.IsAlive)
         f.Close()
         Assert.False(lettore.IsAlive)

@@ -582,7 +582,7 @@ End Sub
 ''' The input read codes are e and f for inputs 1 and 2, then g, h, i, l, m and n for inputs 3 to 8
 ''' (Button10, 9, 12, 11, 14, 13).
 ''' </summary>
-Private Sub Btn_Leggi_puls_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Leggi_puls1.Click
+Private Sub Btn_Leggi_puls1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Leggi_puls1.Click
     If _serialPort.IsOpen Then
         _serialPort.Write("e")
         TxtSend.Text = "e"
